@@ -1,0 +1,6 @@
+''' <summary>
+''' All behaviour is in the designer: a docked browser loading the chat widget.
+''' </summary>
+Public Class bluelantern
+
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' Stream window; page address and layout are set only in InitializeComponent.
+''' </summary>
+Public Class evviza
+
+End Class
