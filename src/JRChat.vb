@@ -1,0 +1,3 @@
+Public Class JRChat
+
+End Class

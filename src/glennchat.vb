@@ -1,0 +1,3 @@
+Public Class glennchat
+
+End Class

@@ -1,0 +1,3 @@
+Public Class jastaslive
+
+End Class

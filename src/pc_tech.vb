@@ -1,0 +1,3 @@
+Public Class pc_tech
+
+End Class

@@ -1,0 +1,3 @@
+Public Class thelionsden
+
+End Class

@@ -1,0 +1,3 @@
+Public Class thelizardlounge
+
+End Class
