@@ -100,7 +100,7 @@ Public Class other_tools
         ' Port 587 with EnableSsl set means SmtpClient connects in plain text and then upgrades
         ' with STARTTLS. SmtpClient has no implicit-SSL mode, so a port that expects TLS from the
         ' first byte would not work with this setup.
-        SmtpServer.Host = "smtp.gmail.com"
+        SmtpServer.Host = My.Settings.SmtpHost
 
         'This will take care of the SSL parts, if needed.
         SmtpServer.EnableSsl = True
@@ -139,7 +139,7 @@ Public Class other_tools
         SmtpServer.Credentials = New NetworkCredential("invites@mail.example", "YOUR_SMTP_PASSWORD")
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
-        SmtpServer.Host = "smtp.gmail.com"
+        SmtpServer.Host = My.Settings.SmtpHost
 
         'This will take care of the SSL parts, if needed.
         SmtpServer.EnableSsl = True
@@ -169,7 +169,7 @@ Public Class other_tools
         SmtpServer.Credentials = New NetworkCredential("invites@mail.example", "YOUR_SMTP_PASSWORD")
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
-        SmtpServer.Host = "smtp.gmail.com"
+        SmtpServer.Host = My.Settings.SmtpHost
 
         'This will take care of the SSL parts, if needed.
         SmtpServer.EnableSsl = True
@@ -199,7 +199,7 @@ Public Class other_tools
         SmtpServer.Credentials = New NetworkCredential("invites@mail.example", "YOUR_SMTP_PASSWORD")
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
-        SmtpServer.Host = "smtp.gmail.com"
+        SmtpServer.Host = My.Settings.SmtpHost
 
         'This will take care of the SSL parts, if needed.
         SmtpServer.EnableSsl = True
@@ -229,7 +229,7 @@ Public Class other_tools
         SmtpServer.Credentials = New NetworkCredential("invites@mail.example", "YOUR_SMTP_PASSWORD")
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
-        SmtpServer.Host = "smtp.gmail.com"
+        SmtpServer.Host = My.Settings.SmtpHost
 
         'This will take care of the SSL parts, if needed.
         SmtpServer.EnableSsl = True
@@ -260,7 +260,7 @@ Public Class other_tools
         SmtpServer.Credentials = New NetworkCredential("invites@mail.example", "YOUR_SMTP_PASSWORD")
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
-        SmtpServer.Host = "smtp.gmail.com"
+        SmtpServer.Host = My.Settings.SmtpHost
 
         'This will take care of the SSL parts, if needed.
         SmtpServer.EnableSsl = True
@@ -290,7 +290,7 @@ Public Class other_tools
         SmtpServer.Credentials = New NetworkCredential("invites@mail.example", "YOUR_SMTP_PASSWORD")
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
-        SmtpServer.Host = "smtp.gmail.com"
+        SmtpServer.Host = My.Settings.SmtpHost
 
         'This will take care of the SSL parts, if needed.
         SmtpServer.EnableSsl = True
@@ -320,7 +320,7 @@ Public Class other_tools
         SmtpServer.Credentials = New NetworkCredential("invites@mail.example", "YOUR_SMTP_PASSWORD")
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
-        SmtpServer.Host = "smtp.gmail.com"
+        SmtpServer.Host = My.Settings.SmtpHost
 
         'This will take care of the SSL parts, if needed.
         SmtpServer.EnableSsl = True
@@ -349,7 +349,7 @@ Public Class other_tools
         SmtpServer.Credentials = New NetworkCredential("invites@mail.example", "YOUR_SMTP_PASSWORD")
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
-        SmtpServer.Host = "smtp.gmail.com"
+        SmtpServer.Host = My.Settings.SmtpHost
 
         'This will take care of the SSL parts, if needed.
         SmtpServer.EnableSsl = True
