@@ -73,8 +73,6 @@ Public Class SmtpStub
                             writer.WriteLine("250-localhost")
                             If Not secure Then writer.WriteLine("250-STARTTLS")
                             writer.WriteLine("250 AUTH LOGIN")
-                        Case "HELO"
-                            writer.WriteLine("250 localhost")
                         Case "STARTTLS"
                             writer.WriteLine("220 Ready to start TLS")
                             Dim tls As New SslStream(stream)
@@ -134,12 +132,6 @@ Public Class SmtpStub
                             sender = Nothing
                             recipients.Clear()
                             writer.WriteLine("250 OK stored")
-                        Case "RSET"
-                            sender = Nothing
-                            recipients.Clear()
-                            writer.WriteLine("250 OK")
-                        Case "NOOP"
-                            writer.WriteLine("250 OK")
                         Case "QUIT"
                             writer.WriteLine("221 Bye")
                             Exit Do
