@@ -35,7 +35,7 @@ Partial Class alliance
         Me.WebBrowser1.Size = New System.Drawing.Size(536, 360)
         Me.WebBrowser1.TabIndex = 0
         Me.WebBrowser1.Url = New System.Uri("http://widget.mibbit.com/?settings=MIBBIT_SETTINGS_ID&server=irc.wyldr" & _
-                "yde.org&channel=%23allaince&noServerTab=false&promptPass=true", System.UriKind.Absolute)
+                "yde.org&channel=%23alliance&noServerTab=false&promptPass=true", System.UriKind.Absolute)
         '
         'alliance
         '

@@ -94,7 +94,7 @@ Public Class other_tools
         Dim SmtpServer As New SmtpClient()
 
         Dim mail As New MailMessage()
-        SmtpServer.Credentials = New NetworkCredential("invites@mail.example", "YOUR_SMTP_PASSWORD")
+        SmtpServer.Credentials = New NetworkCredential(My.Settings.SmtpUser, My.Settings.SmtpPassword)
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
         ' Port 587 with EnableSsl set means SmtpClient connects in plain text and then upgrades
@@ -110,20 +110,25 @@ Public Class other_tools
         ' I prefer to use a real email so spam filters don't kick the
         ' message into the spam folder.
         mail.From = New MailAddress("sender@mail.example")
-        ' To.Add parses the box text as an address list. An empty box throws ArgumentException and
-        ' a malformed one throws FormatException, both before the box is cleared. Comma-separated
-        ' addresses all become recipients.
-        mail.To.Add(TextBox1.Text)
-        mail.Subject = "Your Invited To Join The Alliance"
-        mail.Body = "A user of the application The Alliance Viewer invited you to the application! If you would like to find out more about this application blease visit either http://www.community.example/ or http://www.vendor.example/alliance/. Don't Let You Buddy Down!!! Join Alliance Viewer!"
-        ' The box is emptied before Send, so if Send throws an SmtpException the typed address is
-        ' already gone.
-        TextBox1.Clear()
-        ' Send is synchronous, so the window stays unresponsive until the server answers. The
-        ' message box below appears only when Send returns without throwing.
-        SmtpServer.Send(mail)
+        Try
+            ' To.Add parses the box text as an address list. An empty box throws ArgumentException and
+            ' a malformed one throws FormatException. Comma-separated addresses all become recipients.
+            mail.To.Add(TextBox1.Text)
+            mail.Subject = "Your Invited To Join The Alliance"
+            mail.Body = "A user of the application The Alliance Viewer invited you to the application! If you would like to find out more about this application blease visit either http://www.community.example/ or http://www.vendor.example/alliance/. Don't Let You Buddy Down!!! Join Alliance Viewer!"
+            ' Send is synchronous, so the window stays unresponsive until the server answers. The
+            ' box is emptied and "Mail Sent!" shown only when Send returns without throwing.
+            SmtpServer.Send(mail)
+            TextBox1.Clear()
 
-        MsgBox("Mail Sent!")
+            MsgBox("Mail Sent!")
+        Catch ex As Exception
+            ' A bad address or a failed send shows its error; the box keeps the typed address.
+            MsgBox(ex.Message)
+        Finally
+            mail.Dispose()
+            SmtpServer.Dispose()
+        End Try
 
     End Sub
 
@@ -136,7 +141,7 @@ Public Class other_tools
         Dim SmtpServer As New SmtpClient()
 
         Dim mail As New MailMessage()
-        SmtpServer.Credentials = New NetworkCredential("invites@mail.example", "YOUR_SMTP_PASSWORD")
+        SmtpServer.Credentials = New NetworkCredential(My.Settings.SmtpUser, My.Settings.SmtpPassword)
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
         SmtpServer.Host = My.Settings.SmtpHost
@@ -149,13 +154,20 @@ Public Class other_tools
         ' I prefer to use a real email so spam filters don't kick the
         ' message into the spam folder.
         mail.From = New MailAddress("sender@mail.example")
-        mail.To.Add(TextBox4.Text)
-        mail.Subject = "Your Invited To Join The Alliance"
-        mail.Body = "A user of the application The Alliance Viewer invited you to the application! If you would like to find out more about this application blease visit either http://www.community.example/ or http://www.vendor.example/alliance/. Don't Let You Buddy Down!!! Join Alliance Viewer!"
-        TextBox4.Clear()
-        SmtpServer.Send(mail)
+        Try
+            mail.To.Add(TextBox4.Text)
+            mail.Subject = "Your Invited To Join The Alliance"
+            mail.Body = "A user of the application The Alliance Viewer invited you to the application! If you would like to find out more about this application blease visit either http://www.community.example/ or http://www.vendor.example/alliance/. Don't Let You Buddy Down!!! Join Alliance Viewer!"
+            SmtpServer.Send(mail)
+            TextBox4.Clear()
 
-        MsgBox("Mail Sent!")
+            MsgBox("Mail Sent!")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            mail.Dispose()
+            SmtpServer.Dispose()
+        End Try
     End Sub
 
     ''' <summary>
@@ -166,7 +178,7 @@ Public Class other_tools
         Dim SmtpServer As New SmtpClient()
 
         Dim mail As New MailMessage()
-        SmtpServer.Credentials = New NetworkCredential("invites@mail.example", "YOUR_SMTP_PASSWORD")
+        SmtpServer.Credentials = New NetworkCredential(My.Settings.SmtpUser, My.Settings.SmtpPassword)
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
         SmtpServer.Host = My.Settings.SmtpHost
@@ -179,13 +191,20 @@ Public Class other_tools
         ' I prefer to use a real email so spam filters don't kick the
         ' message into the spam folder.
         mail.From = New MailAddress("sender@mail.example")
-        mail.To.Add(TextBox6.Text)
-        mail.Subject = "Your Invited To Join The Alliance"
-        mail.Body = "A user of the application The Alliance Viewer invited you to the application! If you would like to find out more about this application blease visit either http://www.community.example/ or http://www.vendor.example/alliance/. Don't Let You Buddy Down!!! Join Alliance Viewer!"
-        TextBox6.Clear()
-        SmtpServer.Send(mail)
+        Try
+            mail.To.Add(TextBox6.Text)
+            mail.Subject = "Your Invited To Join The Alliance"
+            mail.Body = "A user of the application The Alliance Viewer invited you to the application! If you would like to find out more about this application blease visit either http://www.community.example/ or http://www.vendor.example/alliance/. Don't Let You Buddy Down!!! Join Alliance Viewer!"
+            SmtpServer.Send(mail)
+            TextBox6.Clear()
 
-        MsgBox("Mail Sent!")
+            MsgBox("Mail Sent!")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            mail.Dispose()
+            SmtpServer.Dispose()
+        End Try
     End Sub
 
     ''' <summary>
@@ -196,7 +215,7 @@ Public Class other_tools
         Dim SmtpServer As New SmtpClient()
 
         Dim mail As New MailMessage()
-        SmtpServer.Credentials = New NetworkCredential("invites@mail.example", "YOUR_SMTP_PASSWORD")
+        SmtpServer.Credentials = New NetworkCredential(My.Settings.SmtpUser, My.Settings.SmtpPassword)
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
         SmtpServer.Host = My.Settings.SmtpHost
@@ -209,13 +228,20 @@ Public Class other_tools
         ' I prefer to use a real email so spam filters don't kick the
         ' message into the spam folder.
         mail.From = New MailAddress("sender@mail.example")
-        mail.To.Add(TextBox12.Text)
-        mail.Subject = "Your Invited To Join The Alliance"
-        mail.Body = "A user of the application The Alliance Viewer invited you to the application! If you would like to find out more about this application blease visit either http://www.community.example/ or http://www.vendor.example/alliance/. Don't Let You Buddy Down!!! Join Alliance Viewer!"
-        TextBox12.Clear()
-        SmtpServer.Send(mail)
+        Try
+            mail.To.Add(TextBox12.Text)
+            mail.Subject = "Your Invited To Join The Alliance"
+            mail.Body = "A user of the application The Alliance Viewer invited you to the application! If you would like to find out more about this application blease visit either http://www.community.example/ or http://www.vendor.example/alliance/. Don't Let You Buddy Down!!! Join Alliance Viewer!"
+            SmtpServer.Send(mail)
+            TextBox12.Clear()
 
-        MsgBox("Mail Sent!")
+            MsgBox("Mail Sent!")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            mail.Dispose()
+            SmtpServer.Dispose()
+        End Try
     End Sub
 
     ''' <summary>
@@ -226,7 +252,7 @@ Public Class other_tools
         Dim SmtpServer As New SmtpClient()
 
         Dim mail As New MailMessage()
-        SmtpServer.Credentials = New NetworkCredential("invites@mail.example", "YOUR_SMTP_PASSWORD")
+        SmtpServer.Credentials = New NetworkCredential(My.Settings.SmtpUser, My.Settings.SmtpPassword)
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
         SmtpServer.Host = My.Settings.SmtpHost
@@ -239,13 +265,20 @@ Public Class other_tools
         ' I prefer to use a real email so spam filters don't kick the
         ' message into the spam folder.
         mail.From = New MailAddress("sender@mail.example")
-        mail.To.Add(TextBox10.Text)
-        mail.Subject = "Your Invited To Join The Alliance"
-        mail.Body = "A user of the application The Alliance Viewer invited you to the application! If you would like to find out more about this application blease visit either http://www.community.example/ or http://www.vendor.example/alliance/. Don't Let You Buddy Down!!! Join Alliance Viewer!"
-        TextBox10.Clear()
-        SmtpServer.Send(mail)
+        Try
+            mail.To.Add(TextBox10.Text)
+            mail.Subject = "Your Invited To Join The Alliance"
+            mail.Body = "A user of the application The Alliance Viewer invited you to the application! If you would like to find out more about this application blease visit either http://www.community.example/ or http://www.vendor.example/alliance/. Don't Let You Buddy Down!!! Join Alliance Viewer!"
+            SmtpServer.Send(mail)
+            TextBox10.Clear()
 
-        MsgBox("Mail Sent!")
+            MsgBox("Mail Sent!")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            mail.Dispose()
+            SmtpServer.Dispose()
+        End Try
 
     End Sub
 
@@ -257,7 +290,7 @@ Public Class other_tools
         Dim SmtpServer As New SmtpClient()
 
         Dim mail As New MailMessage()
-        SmtpServer.Credentials = New NetworkCredential("invites@mail.example", "YOUR_SMTP_PASSWORD")
+        SmtpServer.Credentials = New NetworkCredential(My.Settings.SmtpUser, My.Settings.SmtpPassword)
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
         SmtpServer.Host = My.Settings.SmtpHost
@@ -270,13 +303,20 @@ Public Class other_tools
         ' I prefer to use a real email so spam filters don't kick the
         ' message into the spam folder.
         mail.From = New MailAddress("sender@mail.example")
-        mail.To.Add(TextBox8.Text)
-        mail.Subject = "Your Invited To Join The Alliance"
-        mail.Body = "A user of the application The Alliance Viewer invited you to the application! If you would like to find out more about this application blease visit either http://www.community.example/ or http://www.vendor.example/alliance/. Don't Let You Buddy Down!!! Join Alliance Viewer!"
-        TextBox8.Clear()
-        SmtpServer.Send(mail)
+        Try
+            mail.To.Add(TextBox8.Text)
+            mail.Subject = "Your Invited To Join The Alliance"
+            mail.Body = "A user of the application The Alliance Viewer invited you to the application! If you would like to find out more about this application blease visit either http://www.community.example/ or http://www.vendor.example/alliance/. Don't Let You Buddy Down!!! Join Alliance Viewer!"
+            SmtpServer.Send(mail)
+            TextBox8.Clear()
 
-        MsgBox("Mail Sent!")
+            MsgBox("Mail Sent!")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            mail.Dispose()
+            SmtpServer.Dispose()
+        End Try
     End Sub
 
     ''' <summary>
@@ -287,7 +327,7 @@ Public Class other_tools
         Dim SmtpServer As New SmtpClient()
 
         Dim mail As New MailMessage()
-        SmtpServer.Credentials = New NetworkCredential("invites@mail.example", "YOUR_SMTP_PASSWORD")
+        SmtpServer.Credentials = New NetworkCredential(My.Settings.SmtpUser, My.Settings.SmtpPassword)
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
         SmtpServer.Host = My.Settings.SmtpHost
@@ -300,13 +340,20 @@ Public Class other_tools
         ' I prefer to use a real email so spam filters don't kick the
         ' message into the spam folder.
         mail.From = New MailAddress("sender@mail.example")
-        mail.To.Add(TextBox18.Text)
-        mail.Subject = "Your Invited To Join The Alliance"
-        mail.Body = "A user of the application The Alliance Viewer invited you to the application! If you would like to find out more about this application blease visit either http://www.community.example/ or http://www.vendor.example/alliance/. Don't Let You Buddy Down!!! Join Alliance Viewer!"
-        TextBox18.Clear()
-        SmtpServer.Send(mail)
+        Try
+            mail.To.Add(TextBox18.Text)
+            mail.Subject = "Your Invited To Join The Alliance"
+            mail.Body = "A user of the application The Alliance Viewer invited you to the application! If you would like to find out more about this application blease visit either http://www.community.example/ or http://www.vendor.example/alliance/. Don't Let You Buddy Down!!! Join Alliance Viewer!"
+            SmtpServer.Send(mail)
+            TextBox18.Clear()
 
-        MsgBox("Mail Sent!")
+            MsgBox("Mail Sent!")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            mail.Dispose()
+            SmtpServer.Dispose()
+        End Try
     End Sub
 
     ''' <summary>
@@ -317,7 +364,7 @@ Public Class other_tools
         Dim SmtpServer As New SmtpClient()
 
         Dim mail As New MailMessage()
-        SmtpServer.Credentials = New NetworkCredential("invites@mail.example", "YOUR_SMTP_PASSWORD")
+        SmtpServer.Credentials = New NetworkCredential(My.Settings.SmtpUser, My.Settings.SmtpPassword)
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
         SmtpServer.Host = My.Settings.SmtpHost
@@ -330,12 +377,19 @@ Public Class other_tools
         ' I prefer to use a real email so spam filters don't kick the
         ' message into the spam folder.
         mail.From = New MailAddress("sender@mail.example")
-        mail.To.Add(TextBox16.Text)
-        mail.Subject = "Your Invited To Join The Alliance"
-        mail.Body = "A user of the application The Alliance Viewer invited you to the application! If you would like to find out more about this application blease visit either http://www.community.example/ or http://www.vendor.example/alliance/. Don't Let You Buddy Down!!! Join Alliance Viewer!"
-        TextBox16.Clear()
-        SmtpServer.Send(mail)
-        MsgBox("Mail Sent!")
+        Try
+            mail.To.Add(TextBox16.Text)
+            mail.Subject = "Your Invited To Join The Alliance"
+            mail.Body = "A user of the application The Alliance Viewer invited you to the application! If you would like to find out more about this application blease visit either http://www.community.example/ or http://www.vendor.example/alliance/. Don't Let You Buddy Down!!! Join Alliance Viewer!"
+            SmtpServer.Send(mail)
+            TextBox16.Clear()
+            MsgBox("Mail Sent!")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            mail.Dispose()
+            SmtpServer.Dispose()
+        End Try
     End Sub
 
     ''' <summary>
@@ -346,7 +400,7 @@ Public Class other_tools
         Dim SmtpServer As New SmtpClient()
 
         Dim mail As New MailMessage()
-        SmtpServer.Credentials = New NetworkCredential("invites@mail.example", "YOUR_SMTP_PASSWORD")
+        SmtpServer.Credentials = New NetworkCredential(My.Settings.SmtpUser, My.Settings.SmtpPassword)
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
         SmtpServer.Host = My.Settings.SmtpHost
@@ -359,12 +413,19 @@ Public Class other_tools
         ' I prefer to use a real email so spam filters don't kick the
         ' message into the spam folder.
         mail.From = New MailAddress("sender@mail.example")
-        mail.To.Add(TextBox14.Text)
-        mail.Subject = "Your Invited To Join The Alliance"
-        mail.Body = "A user of the application The Alliance Viewer invited you to the application! If you would like to find out more about this application blease visit either http://www.community.example/ or http://www.vendor.example/alliance/. Don't Let You Buddy Down!!! Join Alliance Viewer!"
-        TextBox14.Clear()
-        SmtpServer.Send(mail)
-        MsgBox("Mail Sent!")
+        Try
+            mail.To.Add(TextBox14.Text)
+            mail.Subject = "Your Invited To Join The Alliance"
+            mail.Body = "A user of the application The Alliance Viewer invited you to the application! If you would like to find out more about this application blease visit either http://www.community.example/ or http://www.vendor.example/alliance/. Don't Let You Buddy Down!!! Join Alliance Viewer!"
+            SmtpServer.Send(mail)
+            TextBox14.Clear()
+            MsgBox("Mail Sent!")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            mail.Dispose()
+            SmtpServer.Dispose()
+        End Try
     End Sub
 
     Private Sub WebBrowser2_DocumentCompleted_1(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs)

@@ -4,7 +4,8 @@
 ' and password it was started with, and stores each message it takes as a .eml file in its folder.
 '
 ' Usage: mono SmtpStub.exe [port [folder [user password]]]
-' Defaults: port 587, folder "mail", and the user name and password that the Invite code sends.
+' Defaults: port 587, folder "mail", and the user name and password that the Invite code sends by
+' default (its settings SmtpUser and SmtpPassword).
 
 Public Class SmtpStub
 

@@ -8,11 +8,13 @@ Public Class InviteTests
     Public Class MailServer
         Implements IDisposable
 
-        Public ReadOnly Server As New SmtpStub.SmtpStub(587, IO.Path.Combine(IO.Path.GetTempPath(), "alliance-invites-" & Guid.NewGuid().ToString("N")), "invites@mail.example", "YOUR_SMTP_PASSWORD")
+        Public ReadOnly Server As New SmtpStub.SmtpStub(587, IO.Path.Combine(IO.Path.GetTempPath(), "alliance-invites-" & Guid.NewGuid().ToString("N")), "account@mail.example", "account-password")
 
         Public Sub New()
             Server.Start()
             Alliance_Viewer.My.MySettings.Default.SmtpHost = "localhost"
+            Alliance_Viewer.My.MySettings.Default("SmtpUser") = "account@mail.example"
+            Alliance_Viewer.My.MySettings.Default("SmtpPassword") = "account-password"
             Dim trusted As String = Server.Certificate.GetCertHashString()
             Net.ServicePointManager.ServerCertificateValidationCallback = Function(s, certificate, chain, errors) certificate.GetCertHashString() = trusted
         End Sub
@@ -89,11 +91,23 @@ Public Class InviteTests
     End Sub
 
     <Fact>
-    Public Sub AnEmptyBoxThrowsAndSendsNothing()
+    Public Sub AFailedInviteShowsItsErrorAndKeepsTheAddress()
         App.Forms.other_tools.TextBox1.Text = ""
-        Assert.Throws(Of ArgumentException)(Sub() ClickInvite(App.Forms.other_tools.Button1))
+        ClickInvite(App.Forms.other_tools.Button1)
+        Assert.NotNull(shown)
+        Assert.NotEqual("Mail Sent!", shown)
+
+        Alliance_Viewer.My.MySettings.Default("SmtpPassword") = "wrong-password"
+        Try
+            App.Forms.other_tools.TextBox1.Text = "friend@mail.example"
+            ClickInvite(App.Forms.other_tools.Button1)
+        Finally
+            Alliance_Viewer.My.MySettings.Default("SmtpPassword") = "account-password"
+        End Try
+        Assert.Equal("friend@mail.example", App.Forms.other_tools.TextBox1.Text)
+        Assert.NotNull(shown)
+        Assert.NotEqual("Mail Sent!", shown)
         Assert.Empty(Stored())
-        Assert.Null(shown)
     End Sub
 
 End Class
