@@ -93,7 +93,7 @@ Public Class other_tools
         'Start of Invite Via Email Code http://msdn.microsoft.com/en-us/library/system.net.mail.mailmessage.aspx
         Dim SmtpServer As New SmtpClient()
 
-        Dim mail As New MailMessage()
+        Dim mail As MailMessage
         SmtpServer.Credentials = New NetworkCredential(My.Settings.SmtpUser, My.Settings.SmtpPassword)
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
@@ -140,7 +140,7 @@ Public Class other_tools
         'Start of Invite Via Email Code http://msdn.microsoft.com/en-us/library/system.net.mail.mailmessage.aspx
         Dim SmtpServer As New SmtpClient()
 
-        Dim mail As New MailMessage()
+        Dim mail As MailMessage
         SmtpServer.Credentials = New NetworkCredential(My.Settings.SmtpUser, My.Settings.SmtpPassword)
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
@@ -177,7 +177,7 @@ Public Class other_tools
         'Start of Invite Via Email Code http://msdn.microsoft.com/en-us/library/system.net.mail.mailmessage.aspx
         Dim SmtpServer As New SmtpClient()
 
-        Dim mail As New MailMessage()
+        Dim mail As MailMessage
         SmtpServer.Credentials = New NetworkCredential(My.Settings.SmtpUser, My.Settings.SmtpPassword)
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
@@ -214,7 +214,7 @@ Public Class other_tools
         'Start of Invite Via Email Code http://msdn.microsoft.com/en-us/library/system.net.mail.mailmessage.aspx
         Dim SmtpServer As New SmtpClient()
 
-        Dim mail As New MailMessage()
+        Dim mail As MailMessage
         SmtpServer.Credentials = New NetworkCredential(My.Settings.SmtpUser, My.Settings.SmtpPassword)
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
@@ -251,7 +251,7 @@ Public Class other_tools
         'Start of Invite Via Email Code http://msdn.microsoft.com/en-us/library/system.net.mail.mailmessage.aspx
         Dim SmtpServer As New SmtpClient()
 
-        Dim mail As New MailMessage()
+        Dim mail As MailMessage
         SmtpServer.Credentials = New NetworkCredential(My.Settings.SmtpUser, My.Settings.SmtpPassword)
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
@@ -289,7 +289,7 @@ Public Class other_tools
         'Start of Invite Via Email Code http://msdn.microsoft.com/en-us/library/system.net.mail.mailmessage.aspx
         Dim SmtpServer As New SmtpClient()
 
-        Dim mail As New MailMessage()
+        Dim mail As MailMessage
         SmtpServer.Credentials = New NetworkCredential(My.Settings.SmtpUser, My.Settings.SmtpPassword)
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
@@ -326,7 +326,7 @@ Public Class other_tools
         'Start of Invite Via Email Code http://msdn.microsoft.com/en-us/library/system.net.mail.mailmessage.aspx
         Dim SmtpServer As New SmtpClient()
 
-        Dim mail As New MailMessage()
+        Dim mail As MailMessage
         SmtpServer.Credentials = New NetworkCredential(My.Settings.SmtpUser, My.Settings.SmtpPassword)
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
@@ -363,7 +363,7 @@ Public Class other_tools
         'Start of Invite Via Email Code http://msdn.microsoft.com/en-us/library/system.net.mail.mailmessage.aspx
         Dim SmtpServer As New SmtpClient()
 
-        Dim mail As New MailMessage()
+        Dim mail As MailMessage
         SmtpServer.Credentials = New NetworkCredential(My.Settings.SmtpUser, My.Settings.SmtpPassword)
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
@@ -399,7 +399,7 @@ Public Class other_tools
         'Start of Invite Via Email Code http://msdn.microsoft.com/en-us/library/system.net.mail.mailmessage.aspx
         Dim SmtpServer As New SmtpClient()
 
-        Dim mail As New MailMessage()
+        Dim mail As MailMessage
         SmtpServer.Credentials = New NetworkCredential(My.Settings.SmtpUser, My.Settings.SmtpPassword)
         'gmail port // usually gmail uses STARTTLS
         SmtpServer.Port = 587
